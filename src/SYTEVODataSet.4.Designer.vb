@@ -422,6 +422,228 @@ Partial Public Class SYTEVODataSet
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DannyeRowChangeEventHandler(ByVal sender As Object, ByVal e As DannyeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub ObjavyRowChangeEventHandler(ByVal sender As Object, ByVal e As ObjavyRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TPeriodRowChangeEventHandler(ByVal sender As Object, ByVal e As TPeriodRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TypSmRowChangeEventHandler(ByVal sender As Object, ByVal e As TypSmRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub BudPRowChangeEventHandler(ByVal sender As Object, ByVal e As BudPRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub BudRRowChangeEventHandler(ByVal sender As Object, ByVal e As BudRRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub InOutHRowChangeEventHandler(ByVal sender As Object, ByVal e As InOutHRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub KvitEEDataFuRowChangeEventHandler(ByVal sender As Object, ByVal e As KvitEEDataFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub MonitorBudUcFuRowChangeEventHandler(ByVal sender As Object, ByVal e As MonitorBudUcFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub MonitorBudUcNFuRowChangeEventHandler(ByVal sender As Object, ByVal e As MonitorBudUcNFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub MonitorPrihUcFuRowChangeEventHandler(ByVal sender As Object, ByVal e As MonitorPrihUcFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub MonitorPrihUcNFuRowChangeEventHandler(ByVal sender As Object, ByVal e As MonitorPrihUcNFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub StatRashFFuRowChangeEventHandler(ByVal sender As Object, ByVal e As StatRashFFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub SumBudRashFuRowChangeEventHandler(ByVal sender As Object, ByVal e As SumBudRashFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub SumStatRashFuRowChangeEventHandler(ByVal sender As Object, ByVal e As SumStatRashFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TariffEEFuRowChangeEventHandler(ByVal sender As Object, ByVal e As TariffEEFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TRashScFuRowChangeEventHandler(ByVal sender As Object, ByVal e As TRashScFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcastkiHozEEFuRowChangeEventHandler(ByVal sender As Object, ByVal e As UcastkiHozEEFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcetEEFuRowChangeEventHandler(ByVal sender As Object, ByVal e As UcetEEFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcPoHozRowChangeEventHandler(ByVal sender As Object, ByVal e As UcPoHozRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub KvitEEFuRowChangeEventHandler(ByVal sender As Object, ByVal e As KvitEEFuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub KvitEEFu1RowChangeEventHandler(ByVal sender As Object, ByVal e As KvitEEFu1RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub KvitEEFu2RowChangeEventHandler(ByVal sender As Object, ByVal e As KvitEEFu2RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcetEERowChangeEventHandler(ByVal sender As Object, ByVal e As UcetEERowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OrgRowChangeEventHandler(ByVal sender As Object, ByVal e As OrgRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub PokNeVnesenyRowChangeEventHandler(ByVal sender As Object, ByVal e As PokNeVnesenyRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub PokNeVnesenyWRowChangeEventHandler(ByVal sender As Object, ByVal e As PokNeVnesenyWRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TypTarWRowChangeEventHandler(ByVal sender As Object, ByVal e As TypTarWRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TariffWRowChangeEventHandler(ByVal sender As Object, ByVal e As TariffWRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcetWHozRowChangeEventHandler(ByVal sender As Object, ByVal e As UcetWHozRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcetWRowChangeEventHandler(ByVal sender As Object, ByVal e As UcetWRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TPrihEERowChangeEventHandler(ByVal sender As Object, ByVal e As TPrihEERowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TPrihWRowChangeEventHandler(ByVal sender As Object, ByVal e As TPrihWRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcetEEHozRowChangeEventHandler(ByVal sender As Object, ByVal e As UcetEEHozRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgUcEERowChangeEventHandler(ByVal sender As Object, ByVal e As DolgUcEERowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgiUcWRowChangeEventHandler(ByVal sender As Object, ByVal e As DolgiUcWRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcastkiHozWRowChangeEventHandler(ByVal sender As Object, ByVal e As UcastkiHozWRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub TypSm1RowChangeEventHandler(ByVal sender As Object, ByVal e As TypSm1RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcastkiHozRowChangeEventHandler(ByVal sender As Object, ByVal e As UcastkiHozRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgUcStatRowChangeEventHandler(ByVal sender As Object, ByVal e As DolgUcStatRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgUcEE1RowChangeEventHandler(ByVal sender As Object, ByVal e As DolgUcEE1RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgiUcW1RowChangeEventHandler(ByVal sender As Object, ByVal e As DolgiUcW1RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcastkiRowChangeEventHandler(ByVal sender As Object, ByVal e As UcastkiRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub MonitorBudUcRowChangeEventHandler(ByVal sender As Object, ByVal e As MonitorBudUcRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub MonitorPrihUcRowChangeEventHandler(ByVal sender As Object, ByVal e As MonitorPrihUcRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgHozPrPerRowChangeEventHandler(ByVal sender As Object, ByVal e As DolgHozPrPerRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub StatRashRowChangeEventHandler(ByVal sender As Object, ByVal e As StatRashRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgiUcEEPotRowChangeEventHandler(ByVal sender As Object, ByVal e As DolgiUcEEPotRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgUcDrPerRowChangeEventHandler(ByVal sender As Object, ByVal e As DolgUcDrPerRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub HozjainRowChangeEventHandler(ByVal sender As Object, ByVal e As HozjainRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub SumTarifRowChangeEventHandler(ByVal sender As Object, ByVal e As SumTarifRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Hozjain1RowChangeEventHandler(ByVal sender As Object, ByVal e As Hozjain1RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub RScRowChangeEventHandler(ByVal sender As Object, ByVal e As RScRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Dannye1RowChangeEventHandler(ByVal sender As Object, ByVal e As Dannye1RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OperEEUcNIRowChangeEventHandler(ByVal sender As Object, ByVal e As OperEEUcNIRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OperPotNIRowChangeEventHandler(ByVal sender As Object, ByVal e As OperPotNIRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub GolosRowChangeEventHandler(ByVal sender As Object, ByVal e As GolosRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OtvetGolosRowChangeEventHandler(ByVal sender As Object, ByVal e As OtvetGolosRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OtvetFIORowChangeEventHandler(ByVal sender As Object, ByVal e As OtvetFIORowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub VoprosGolosRowChangeEventHandler(ByVal sender As Object, ByVal e As VoprosGolosRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OtvetGolosCNameRowChangeEventHandler(ByVal sender As Object, ByVal e As OtvetGolosCNameRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OperGUcNIRowChangeEventHandler(ByVal sender As Object, ByVal e As OperGUcNIRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcastkiGazRowChangeEventHandler(ByVal sender As Object, ByVal e As UcastkiGazRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcetGRowChangeEventHandler(ByVal sender As Object, ByVal e As UcetGRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OperEEUcAllNIRowChangeEventHandler(ByVal sender As Object, ByVal e As OperEEUcAllNIRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub DolgUcEEpRowChangeEventHandler(ByVal sender As Object, ByVal e As DolgUcEEpRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub UcetEEKvitRowChangeEventHandler(ByVal sender As Object, ByVal e As UcetEEKvitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub IdGolNoRowChangeEventHandler(ByVal sender As Object, ByVal e As IdGolNoRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub OtvetVoprosRepRowChangeEventHandler(ByVal sender As Object, ByVal e As OtvetVoprosRepRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub VoprosGolosRep0RowChangeEventHandler(ByVal sender As Object, ByVal e As VoprosGolosRep0RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Hozjain2RowChangeEventHandler(ByVal sender As Object, ByVal e As Hozjain2RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub NeGolosRowChangeEventHandler(ByVal sender As Object, ByVal e As NeGolosRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub LinkRowChangeEventHandler(ByVal sender As Object, ByVal e As LinkRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub QRTableRowChangeEventHandler(ByVal sender As Object, ByVal e As QRTableRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
