@@ -205,7 +205,8 @@ Class TdsSession
         If pg IsNot Nothing AndAlso pg.State = ConnectionState.Open Then Return
         If pg IsNot Nothing Then pg.Dispose()
         tx = Nothing
-        pg = New NpgsqlConnection(pgConnectionString)
+        ' a PostgreSQL session of its own for each client connection (SqlClient pools those already)
+        pg = New NpgsqlConnection(New NpgsqlConnectionStringBuilder(pgConnectionString) With {.Pooling = False}.ConnectionString)
         pg.Open()
     End Sub
 
