@@ -9,13 +9,17 @@ REPO="$(cd "$HERE/../.." && pwd)"
 PGPORT="${PGPORT:-54330}"
 SQLPORT="${SQLPORT:-14330}"
 RUN="$REPO/.pgdata"
-DATA="$RUN/pg$PGPORT"
 
 if ! ls /usr/lib/postgresql/*/bin/initdb >/dev/null 2>&1; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y postgresql
 fi
 PGBIN="$(dirname "$(ls /usr/lib/postgresql/*/bin/initdb | sort -V | tail -1)")"
+DATA="$RUN/pg$PGPORT"
+# the postgres user must reach the data directory; where it cannot (a repo under /root), use the temp folder
+if [ "$(id -u)" = 0 ] && id postgres >/dev/null 2>&1 && ! runuser -u postgres -- test -x "$REPO"; then
+    DATA="${TMPDIR:-/tmp}/sytevo-pg$PGPORT"
+fi
 
 # PostgreSQL refuses to run as root: run its tools as the postgres user then.
 as_pg() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi; }
@@ -40,7 +44,7 @@ fi
 # The stand-in goes down while its database is made anew.
 "$HERE/stop.sh" --keep-pg
 
-PSQL=(env PGOPTIONS=-cclient_min_messages=warning psql -X -q -h 127.0.0.1 -p "$PGPORT" -U postgres -v ON_ERROR_STOP=1)
+PSQL=(env PGOPTIONS=-cclient_min_messages=warning "$PGBIN/psql" -X -q -h 127.0.0.1 -p "$PGPORT" -U postgres -v ON_ERROR_STOP=1)
 "${PSQL[@]}" -d postgres -c "DROP DATABASE IF EXISTS sytevo WITH (FORCE)" -c "CREATE DATABASE sytevo"
 FILES=(-f "$HERE/prelude.sql")
 [ -f "$REPO/db/SYTEVO.sql" ] && FILES+=(-f "$REPO/db/SYTEVO.sql")

@@ -7,6 +7,10 @@ PGPORT="${PGPORT:-54330}"
 SQLPORT="${SQLPORT:-14330}"
 RUN="$REPO/.pgdata"
 DATA="$RUN/pg$PGPORT"
+# the postgres user must reach the data directory; where it cannot (a repo under /root), use the temp folder
+if [ "$(id -u)" = 0 ] && id postgres >/dev/null 2>&1 && ! runuser -u postgres -- test -x "$REPO"; then
+    DATA="${TMPDIR:-/tmp}/sytevo-pg$PGPORT"
+fi
 
 PIDFILE="$RUN/sqlserver$SQLPORT.pid"
 if [ -f "$PIDFILE" ]; then
