@@ -17,12 +17,12 @@ fi
 PGBIN="$(dirname "$(ls /usr/lib/postgresql/*/bin/initdb | sort -V | tail -1)")"
 DATA="$RUN/pg$PGPORT"
 # the postgres user must reach the data directory; where it cannot (a repo under /root), use the temp folder
-if [ "$(id -u)" = 0 ] && id postgres >/dev/null 2>&1 && ! runuser -u postgres -- test -x "$REPO"; then
+if [ "$(id -u)" = 0 ] && id postgres >/dev/null 2>&1 && ! (cd / && runuser -u postgres -- test -x "$REPO"); then
     DATA="${TMPDIR:-/tmp}/sytevo-pg$PGPORT"
 fi
 
 # PostgreSQL refuses to run as root: run its tools as the postgres user then.
-as_pg() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi; }
+as_pg() { if [ "$(id -u)" = 0 ]; then (cd / && runuser -u postgres -- "$@"); else "$@"; fi; }
 
 mkdir -p "$RUN"
 chmod 755 "$RUN"

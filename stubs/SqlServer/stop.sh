@@ -8,7 +8,7 @@ SQLPORT="${SQLPORT:-14330}"
 RUN="$REPO/.pgdata"
 DATA="$RUN/pg$PGPORT"
 # the postgres user must reach the data directory; where it cannot (a repo under /root), use the temp folder
-if [ "$(id -u)" = 0 ] && id postgres >/dev/null 2>&1 && ! runuser -u postgres -- test -x "$REPO"; then
+if [ "$(id -u)" = 0 ] && id postgres >/dev/null 2>&1 && ! (cd / && runuser -u postgres -- test -x "$REPO"); then
     DATA="${TMPDIR:-/tmp}/sytevo-pg$PGPORT"
 fi
 
@@ -24,7 +24,7 @@ fi
 if [ -f "$DATA/postmaster.pid" ]; then
     PGBIN="$(dirname "$(ls /usr/lib/postgresql/*/bin/pg_ctl | sort -V | tail -1)")"
     if [ "$(id -u)" = 0 ]; then
-        runuser -u postgres -- "$PGBIN/pg_ctl" -D "$DATA" -m fast -w stop >/dev/null
+        (cd / && runuser -u postgres -- "$PGBIN/pg_ctl" -D "$DATA" -m fast -w stop >/dev/null)
     else
         "$PGBIN/pg_ctl" -D "$DATA" -m fast -w stop >/dev/null
     fi
