@@ -27,6 +27,9 @@ CREATE FUNCTION dbo.bool_eq_int(boolean, integer) RETURNS boolean LANGUAGE sql I
 CREATE FUNCTION dbo.int_eq_bool(integer, boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT ($1 <> 0) = $2';
 CREATE OPERATOR dbo.= (LEFTARG = boolean, RIGHTARG = integer, FUNCTION = dbo.bool_eq_int, COMMUTATOR = OPERATOR(dbo.=));
 CREATE OPERATOR dbo.= (LEFTARG = integer, RIGHTARG = boolean, FUNCTION = dbo.int_eq_bool, COMMUTATOR = OPERATOR(dbo.=));
+-- 0/1 stored into a bit column (INSERT .. VALUES (.., 1), SET Status = 0): PostgreSQL's integer-to-boolean cast,
+-- explicit only out of the box, is allowed on assignment in this database as T-SQL allows it.
+UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND casttarget = 'boolean'::regtype;
 
 -- ROUND(float, n): PostgreSQL rounds only numeric to n places.
 CREATE FUNCTION dbo.round(double precision, integer) RETURNS double precision
