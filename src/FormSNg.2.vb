@@ -288,6 +288,7 @@ Partial Public Class FormSNg
 
             If Kob >= 0 Then
                 Hdoc = True
+                Timer1.Start()
                 WebBrowser1.Navigate(SSiteSt)
                 ' Moves the selection to the last announcement row.
                 Me.ObjavyBindingSource.MoveLast()
