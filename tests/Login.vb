@@ -16,7 +16,7 @@ Partial Public Module Harness
     End Function
 
     ''' <summary>The program's default form instances (its My.Forms).</summary>
-    Public ReadOnly Property Forms As ObleRo.My.MyProject.MyForms
+    Friend ReadOnly Property Forms As ObleRo.My.MyProject.MyForms
         Get
             Return ObleRo.My.MyProject.Forms
         End Get
