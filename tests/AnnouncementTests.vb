@@ -14,6 +14,7 @@ Public Class AnnouncementTests
     Public Sub ButtonsMoveThroughAnnouncementsAndWriteTheChosenDocument()
         Announcements("Первое", "Второе", "Третье")
         Harness.Ui(Sub()
+                       IO.File.Delete(Application.LocalUserAppDataPath & "\ObTMP.pdf")
                        Dim f = Harness.Login()
                        Dim shown = Function() Text.Encoding.UTF8.GetString(IO.File.ReadAllBytes(f.Sob))
                        Harness.Pump(1200)
