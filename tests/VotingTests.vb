@@ -23,38 +23,34 @@ Public Class VotingTests
         Next
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Harness.Ui(Sub() If Application.OpenForms.OfType(Of Bulut0).Any() Then Harness.Forms.Bulut0.Close())
+    ''' <summary>No votes, and the owner without plots, phone or membership, before and after each test.</summary>
+    Public Sub New()
+        Clean()
+    End Sub
+
+    Private Shared Sub Clean()
         Harness.Exec("DELETE FROM OtvetGolos")
         Harness.Exec("DELETE FROM VoprosGolos")
         Harness.Exec("DELETE FROM Golos")
-        Harness.Exec("DELETE FROM Ucastki WHERE NomUc IN ('12', '15')")
+        Harness.Exec("DELETE FROM Ucastki WHERE Hozjain IN (SELECT Id FROM Hozjain WHERE FIO = @p0)", Owner)
         Harness.Exec("UPDATE Hozjain SET Tlf = NULL, Cl = @p1 WHERE FIO = @p0", Owner, False)
     End Sub
 
-    ''' <summary>On the UI thread: runs the code, closing each message box it shows; returns their texts.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Harness.Ui(Sub() If Application.OpenForms.OfType(Of Bulut0).Any() Then Harness.Forms.Bulut0.Close())
+        Clean()
+    End Sub
+
+    ''' <summary>On the UI thread: the texts of the message boxes the code shows (the harness closes them).</summary>
     Private Shared Function Messages(code As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                   seen.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
-                                   box.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            code()
-        Finally
-            t.Stop()
-        End Try
-        Return seen
+        Dim before = Harness.Messages.Count
+        code()
+        Return Harness.Messages.Skip(before).ToList()
     End Function
 
-    ''' <summary>Logs in (the start-up reminder closed) and opens the voting tab.</summary>
+    ''' <summary>Logs in (the harness closes the start-up reminder) and opens the voting tab.</summary>
     Private Shared Function VotingTab() As FormSNg
-        Dim f As FormSNg = Nothing
-        Messages(Sub() f = Harness.Login())
+        Dim f = Harness.Login()
         f.TabControl1.SelectedTab = f.TabPage10
         Harness.Pump()
         Return f
