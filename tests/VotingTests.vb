@@ -90,6 +90,7 @@ Public Class VotingTests
 
     <Fact>
     Public Sub VotingWritesOneAnswerPerQuestionAndShowsTheAnsweredBallot()
+        Plots(member:=False)
         NewVote("Собрание", False, "Смета", "Отчет")
         Harness.Ui(Sub()
                        Dim f = VotingTab()
@@ -105,7 +106,7 @@ Public Class VotingTests
                    End Sub)
         ' One row per question, with the owner's choice, one vote, this computer and his plots.
         For Each a In {("Смета", True, False), ("Отчет", False, True)}
-            Assert.Equal(1, CInt(Harness.Scalar("SELECT COUNT(*) FROM OtvetGolos o INNER JOIN VoprosGolos v ON v.ID = o.IdVopr WHERE v.Vopros = @p0 AND o.OtvZa = @p1 AND o.OtvProt = @p2 AND o.OtvVozd = @p3 AND o.NoGol = @p3 AND o.KolGol = 1 AND o.FIO = @p4 AND o.CompName = @p5 AND o.NomUc = ' '",
+            Assert.Equal(1, CInt(Harness.Scalar("SELECT COUNT(*) FROM OtvetGolos o INNER JOIN VoprosGolos v ON v.ID = o.IdVopr WHERE v.Vopros = @p0 AND o.OtvZa = @p1 AND o.OtvProt = @p2 AND o.OtvVozd = @p3 AND o.NoGol = @p3 AND o.KolGol = 1 AND o.FIO = @p4 AND o.CompName = @p5 AND o.NomUc = '12 15 Тел: 555'",
                                                 a.Item1, a.Item2, a.Item3, False, Owner, Environment.MachineName)))
         Next
         Assert.Equal(2, Answers())
