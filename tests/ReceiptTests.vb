@@ -24,7 +24,7 @@ Public Class ReceiptTests
         Exec("DELETE FROM TypSm WHERE NTypSm = 'Взносы Q1'")
         Exec("DELETE FROM Ucastki WHERE NomUc = 'Q1'")
         Exec("DELETE FROM RSc WHERE ID IN (901, 902)")
-        Exec("UPDATE Dannye SET Rsc = NULL, Bank = NULL, Bik = NULL, KorSc = NULL, VybRSc = false")
+        Exec("UPDATE Dannye SET Rsc = NULL, Bank = NULL, Bik = NULL, KorSc = NULL, VybRSc = false, PoteriVM = false")
     End Sub
 
     Private Shared Function Png(img As Image) As Byte()
@@ -125,6 +125,24 @@ Public Class ReceiptTests
                    Pump()
                    AssertQr("ST00012|Name=Демо|PersonalAcc=40703810000000000001|BankName=ПАО Банк|BIC=044525000|CorrespAcc=30101810400000000225|PayeeINN=0000000000|Purpose=Оплата воды, участок Q1|LastName=" & Owner, f.PictureW.Image)
                    Assert.Contains("Summa:  " & Environment.NewLine, ReceiptOf(AddressOf f.BKvitanW.PerformClick))
+               End Sub)
+        Finally
+            RemovePlot()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LossesBilledWithTheMeterGoIntoTheElectricityReceipt()
+        Try
+            PutPlot()
+            Exec("UPDATE Dannye SET PoteriVM = true")
+            Ui(Sub()
+                   Dim f = Login()
+                   f.NomUc.SelectedValue = "Q1"
+                   f.TabControl1.SelectedTab = f.TabPage3
+                   Pump()
+                   Assert.Null(f.PicturePot.Image)
+                   Assert.Contains("Summa:  1280 руб. 06 коп.", ReceiptOf(AddressOf f.BKvitanEE.PerformClick))
                End Sub)
         Finally
             RemovePlot()
