@@ -286,7 +286,14 @@ Partial Public Class FormSNg
             ' exists.
             Kob = Me.ObjavyTableAdapter1.GetData().Count - 1
 
+            ' The designer hides the site button and the announcement list with its buttons.
+            SSite.Visible = True
             If Kob >= 0 Then
+                TextOb.Visible = True
+                ButtonBB.Visible = True
+                ButtonB.Visible = True
+                ButtonF.Visible = True
+                ButtonFF.Visible = True
                 Hdoc = True
                 Timer1.Start()
                 WebBrowser1.Navigate(SSiteSt)

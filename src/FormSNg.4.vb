@@ -5,13 +5,13 @@ Partial Public Class FormSNg
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Начисления и платежи владельца за выбранный период: отчет MonitorUc.
+    ''' The owner's charges and payments for the chosen period: the MonitorUc report.
     ''' </summary>
     Public Sub ReValMonitor()
         Try
             MonitorBudUcTableAdapter.Fill(SYTEVODataSet.MonitorBudUc, CType(Period.SelectedValue, String), Hozjain.Text, -1)
             MonitorPrihUcTableAdapter.Fill(SYTEVODataSet.MonitorPrihUc, CType(Period.SelectedValue, String), Hozjain.Text, -1)
-            ' Долги за другие периоды, любые больше нуля.
+            ' Debts from other periods, any above zero.
             DolgHozPrPerTableAdapter.Fill(SYTEVODataSet.DolgHozPrPer, CType(Period.SelectedValue, String), 0, Hozjain.Text)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", MonitorBudUcBindingSource))
@@ -27,8 +27,8 @@ Partial Public Class FormSNg
     End Sub
 
     ''' <summary>
-    ''' Вкладка Электроэнергия для выбранного участка: прошлые показания, тариф, окно занесения
-    ''' показаний, история показаний, оплаты, долги и переплаты.
+    ''' The Электроэнергия tab for the chosen plot: previous readings, tariff, the window for entering
+    ''' readings, reading history, payments, debts and overpayments.
     ''' </summary>
     Public Sub ReNomUcEE()
         Try
@@ -55,13 +55,13 @@ Partial Public Class FormSNg
 
             Dim Tar = TariffEEFuTableAdapter1.GetData(Today)
             If Tar.Count > 0 Then
-                ' Действующий тариф - последний по дате.
+                ' The tariff in force is the latest by date.
                 TekTar1.Text = CStr(Tar(Tar.Count - 1).Odnotar)
                 TekTar2d.Text = CStr(Tar(Tar.Count - 1).DvuhtarDen)
                 TekTar2n.Text = CStr(Tar(Tar.Count - 1).DvuhtarNoch)
             End If
 
-            ' Занести можно только те строки тарифа, по которым есть прошлые показания.
+            ' Only the tariff rows with a previous reading can be entered.
             NastKWTO.Text = ""
             NastKWTDD.Text = ""
             NastKWTDN.Text = ""
@@ -105,7 +105,7 @@ Partial Public Class FormSNg
     End Sub
 
     ''' <summary>
-    ''' Вкладка Вода для выбранного участка, как ReNomUcEE.
+    ''' The Вода tab for the chosen plot, as ReNomUcEE.
     ''' </summary>
     Public Sub ReNomUcW()
         Try
@@ -171,15 +171,15 @@ Partial Public Class FormSNg
     End Sub
 
     ''' <summary>
-    ''' Число из поля; десятичный разделитель - точка или запятая.
+    ''' The number in a box; the decimal separator is a point or a comma.
     ''' </summary>
     Private Function Chislo(T As String, ByRef V As Decimal) As Boolean
         Return Decimal.TryParse(Trim(T).Replace(",", "."), NumberStyles.Number, CultureInfo.InvariantCulture, V)
     End Function
 
     ''' <summary>
-    ''' Одна строка тарифа: текущие показания не меньше прошлых, расход и начисление по тарифу.
-    ''' С Okrugl показания округляются до целых. Пустая строка (нет прошлых показаний) пропускается.
+    ''' One tariff row: the current reading not below the previous one, consumption and charge by the
+    ''' tariff. With Okrugl the reading is rounded to whole units. A row without a previous reading is skipped.
     ''' </summary>
     Private Function RaschetStr(Prosh As TextBox, Nast As TextBox, Rashod As TextBox, TekTar As TextBox, Nacisl As TextBox, Okrugl As Boolean, ByRef Summa As Decimal) As Boolean
         Dim P, N, T As Decimal
@@ -205,7 +205,7 @@ Partial Public Class FormSNg
     End Function
 
     ''' <summary>
-    ''' Расход и начисление по электроэнергии; с CheckOkrugl начисление за месяц округляется до рублей.
+    ''' Electricity consumption and charge; with CheckOkrugl the month's charge is rounded to roubles.
     ''' </summary>
     Private Function RaschetEE(Okrugl As Boolean) As Boolean
         Dim Summa As Decimal = 0
@@ -227,7 +227,7 @@ Partial Public Class FormSNg
     End Function
 
     ''' <summary>
-    ''' Значение поля для записи: Nothing, если строка тарифа не используется.
+    ''' The value of a box to write: Nothing when the tariff row is not used.
     ''' </summary>
     Private Function Pokaz(T As TextBox) As Single?
         Dim V As Decimal
@@ -241,7 +241,7 @@ Partial Public Class FormSNg
             Dim NU As String = CType(NomUc.SelectedValue, String)
             Dim Nac As Decimal = 0
             Chislo(NacislenoEE.Text, Nac)
-            ' Нагорело - начисление за потребленное без округления оплаты: от него считаются потери.
+            ' Nagorelo is the charge for what was used, before the payment rounding: the losses are counted from it.
             Dim Nag As Decimal = 0
             For Each T In {Nacisl1, Nacisl2d, Nacisl2n}
                 Dim V As Decimal

@@ -3,8 +3,8 @@ Imports QRCoder
 Partial Public Class FormSNg
     Inherits Form
 
-    ' QR-код платежа по ГОСТ Р 56042-2014 (ST00012 - текст в UTF-8). Реквизиты из Dannye, а при
-    ' выборе счета (VybRs) - из RSc по IdR. Сумма в QR в копейках и только положительная.
+    ' The payment QR code of GOST R 56042-2014 (ST00012: UTF-8 text). The bank details come from Dannye,
+    ' or from RSc by IdR when the account is chosen (VybRs). The sum is in kopecks and only when positive.
     Public Function QrKvit(Nazn As String, Summa As String, IdR As Object) As Bitmap
         If VybRs Then
             Dim Rs = RScTableAdapter.GetDataRsPoId(CType(IdR, Integer)).First
@@ -33,7 +33,7 @@ Partial Public Class FormSNg
         PictureEE.Image = Nothing
         Try
             Dim Dolg As Decimal
-            ' При PoteriVm потери входят в долг за ЭЭ
+            ' With PoteriVm the losses are part of the electricity debt
             If PoteriVm Then
                 Dolg = Math.Round(CDec(If(DolgUcEEpTableAdapter.DolgU(CType(NomUc.SelectedValue, String)), 0)), 2)
             Else
@@ -68,7 +68,7 @@ Partial Public Class FormSNg
         End Try
     End Sub
 
-    ' Долг по газу - "Задолженность на дату" в выбранной (последней) строке таблицы Gaz
+    ' The gas debt is "Задолженность на дату" of the chosen (last) row of the Gaz grid
     Public Sub KvitanG()
         PictureG.Image = Nothing
         Try
@@ -80,7 +80,7 @@ Partial Public Class FormSNg
         End Try
     End Sub
 
-    ' Квитанция по QR-коду, который только что построил Kvitan.. (NaznPl, SumPl)
+    ' The receipt of the QR code a Kvitan.. method has just built (NaznPl, SumPl)
     Private Sub KvitanOtkr(Pic As PictureBox, Rs As ComboBox)
         If IsNothing(Pic.Image) Then
             i = MsgBox("Отсутствует соединение с сервером")
@@ -112,16 +112,6 @@ Partial Public Class FormSNg
     Private Sub BKvitGaz_Click(sender As Object, e As EventArgs) Handles BKvitGaz.Click
         KvitanG()
         KvitanOtkr(PictureG, CheckRs2)
-    End Sub
-
-    ' Как CheckRs2 на вкладке "Газ": смена счета перестраивает QR-коды вкладки
-    Private Sub CheckRs_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CheckRs.SelectionChangeCommitted
-        KvitanEE()
-        KvitanPot()
-    End Sub
-
-    Private Sub CheckRs1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CheckRs1.SelectionChangeCommitted
-        KvitanW()
     End Sub
 
 End Class

@@ -14,7 +14,7 @@ Public Class KvitVznos
         End Try
     End Sub
 
-    ' Долги участка по сметам; сумма - долг по выбранной смете
+    ' The plot's debts per estimate; the sum is the debt of the chosen estimate
     Private Sub ReSmeta()
         Me.DolgUcStatTableAdapter.Fill(Me.SYTEVODataSet.DolgUcStat, CType(NomUc.SelectedValue, String))
         Summa.Text = CStr(Smeta.SelectedValue)

@@ -1,7 +1,7 @@
 Public Class LoginForm1
 
     ''' <summary>
-    ''' Строка соединения с сервером; FormSNg передает ее всем своим адаптерам.
+    ''' The server connection string; FormSNg hands it to all its adapters.
     ''' </summary>
     Public Cs As String = My.Settings.SYTEVOConnectionString
 
@@ -11,8 +11,8 @@ Public Class LoginForm1
     End Sub
 
     ''' <summary>
-    ''' Владелец проверяется функцией InOutH. Окно входа после входа только скрывается: FormSNg
-    ''' читает из него строку соединения и имя владельца.
+    ''' The owner is checked by the InOutH function. After the login the login form is only hidden:
+    ''' FormSNg reads the connection string and the owner's name from it.
     ''' </summary>
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         Try
@@ -38,7 +38,7 @@ Public Class LoginForm1
     End Sub
 
     ''' <summary>
-    ''' Скрытое окно входа - главная форма приложения: закрываясь вслед за FormSNg, оно завершает программу.
+    ''' The hidden login form is the application's main form: closing after FormSNg, it ends the program.
     ''' </summary>
     Private Sub FormSNg_FormClosed(sender As Object, e As FormClosedEventArgs)
         Me.Close()

@@ -19,11 +19,7 @@ Public Class AnnouncementTests
                        Dim shown = Function() Text.Encoding.UTF8.GetString(IO.File.ReadAllBytes(f.Sob))
                        Harness.Pump(1200)
                        Assert.Equal("%PDF Третье", shown())
-                       ' The designer hides the buttons; they are shown here to be clicked on their tab.
                        f.TabControl1.SelectedTab = f.TabPage1
-                       For Each b In {f.ButtonBB, f.ButtonB, f.ButtonF, f.ButtonFF}
-                           b.Visible = True
-                       Next
                        For Each s In {(f.ButtonBB, "Первое"), (f.ButtonB, "Первое"), (f.ButtonF, "Второе"),
                                       (f.ButtonFF, "Третье"), (f.ButtonF, "Третье")}
                            s.Item1.PerformClick()
