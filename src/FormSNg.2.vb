@@ -235,9 +235,8 @@ Partial Public Class FormSNg
                     Label5.Visible = False
                 End If
 
-                ' Or evaluates both sides. If SumTar returns no value, reading .Value throws, and
-                ' the catch below skips the debt, name-column and gas checks that follow.
-                If SumTarifTableAdapter.SumTar(Hozjain.Text).Value = 0 Or DannyeTableAdapter1.GetData().First.EE = False Then
+                ' Or evaluates both sides. SumTar returns no value for an owner without plots.
+                If If(SumTarifTableAdapter.SumTar(Hozjain.Text), 0) = 0 Or DannyeTableAdapter1.GetData().First.EE = False Then
                     Me.TabControl1.TabPages.Remove(Me.TabPage3)
                     Me.TabControl1.TabPages.Remove(TabPage9)
                 End If

@@ -63,14 +63,14 @@ Partial Public Class FormSNg
                 TADataGridViewTextBoxColumn.Visible = True
                 DTADataGridViewTextBoxColumn.Visible = True
             End If
-            If UcetEETableAdapter.CountT1(CType(NomUcEE.SelectedValue, String)) < 0.0001 Then
+            If If(UcetEETableAdapter.CountT1(CType(NomUcEE.SelectedValue, String)), 0) < 0.0001 Then
                 T1DataGridViewTextBoxColumn.Visible = False
                 DT1DataGridViewTextBoxColumn.Visible = False
             Else
                 T1DataGridViewTextBoxColumn.Visible = True
                 DT1DataGridViewTextBoxColumn.Visible = True
             End If
-            If UcetEETableAdapter.CountT2(CType(NomUcEE.SelectedValue, String)) < 0.0001 Then
+            If If(UcetEETableAdapter.CountT2(CType(NomUcEE.SelectedValue, String)), 0) < 0.0001 Then
                 T2DataGridViewTextBoxColumn.Visible = False
                 DT2DataGridViewTextBoxColumn.Visible = False
             Else

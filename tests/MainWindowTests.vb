@@ -50,6 +50,8 @@ Public Class MainWindowTests
     Public Sub TabsFollowTheAssociationsFlagsAndTheOwnerIsShown()
         Try
             Exec("DELETE FROM Ucastki WHERE Hozjain IN (SELECT Id FROM Hozjain WHERE FIO = @p0)", Owner)
+            ' An owner without plots has no electricity or gas to see.
+            Ui(Sub() Assert.Equal({"Объявление", "Сайт", "Начисления и платежи", "Вода", "Бюджет", "Расходы", "Должники", "Голосование"}, Tabs(Login())))
             Plot("Т-ОК1", 1, True)
             Exec("UPDATE Hozjain SET Tlf = '555-01', Adress = 'ул. Садовая, 1', EMail = 'h@sad.ru' WHERE FIO = @p0", Owner)
             Ui(Sub()
