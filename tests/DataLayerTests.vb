@@ -49,7 +49,7 @@ Public Class DataLayerTests
     <Fact>
     Public Sub BudgetFunctionsFilterByEstimateWithMinusOneForAll()
         Harness.Exec("INSERT INTO TypSm (NTypSm, Visibl) VALUES ('Смета Т1', 1), ('Смета Т2', 1)")
-        Harness.Exec("INSERT INTO StatRash (NStRash, Period, TypSm, Summa) SELECT 'Статья ' + NTypSm, '2030-2031', Id, 1000 FROM TypSm WHERE NTypSm LIKE 'Смета Т%'")
+        Harness.Exec("INSERT INTO StatRash (NStRash, Period, TypSm, Summa) SELECT 'Статья ' + NTypSm, '2030-2031', Id, 1000 FROM TypSm WHERE NTypSm IN ('Смета Т1', 'Смета Т2')")
         Dim ts = CInt(Harness.Scalar("SELECT Id FROM TypSm WHERE NTypSm = 'Смета Т1'"))
         Dim a As New BudRTableAdapter()
         a.Connection.ConnectionString = Harness.Cs
