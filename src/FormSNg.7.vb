@@ -3,40 +3,27 @@ Partial Public Class FormSNg
 
 #Region "Сайт"
     ''' <summary>
-    ''' "&lt;&lt;", "&lt;", "&gt;", "&gt;&gt;": the first, previous, next or last announcement. At the first or
-    ''' last one the position stays and the same document is shown again.
+    ''' "&lt;&lt;", "&lt;", "&gt;", "&gt;&gt;": the first, previous, next or last announcement, then shown as a
+    ''' choice in TextOb is. At the first or last one the position stays and the same document is shown again.
     ''' </summary>
     Private Sub ButtonBB_Click(sender As Object, e As EventArgs) Handles ButtonBB.Click
         Me.ObjavyBindingSource.MoveFirst()
-        VybOb()
+        TextOb_SelectionChangeCommitted(sender, e)
     End Sub
 
     Private Sub ButtonB_Click(sender As Object, e As EventArgs) Handles ButtonB.Click
         Me.ObjavyBindingSource.MovePrevious()
-        VybOb()
+        TextOb_SelectionChangeCommitted(sender, e)
     End Sub
 
     Private Sub ButtonF_Click(sender As Object, e As EventArgs) Handles ButtonF.Click
         Me.ObjavyBindingSource.MoveNext()
-        VybOb()
+        TextOb_SelectionChangeCommitted(sender, e)
     End Sub
 
     Private Sub ButtonFF_Click(sender As Object, e As EventArgs) Handles ButtonFF.Click
         Me.ObjavyBindingSource.MoveLast()
-        VybOb()
-    End Sub
-
-    ''' <summary>
-    ''' As TextOb does: Kob takes the chosen announcement, the browser is blanked so that it lets go
-    ''' of the previous document, and Timer1 shows the new one on its next tick.
-    ''' </summary>
-    Private Sub VybOb()
-        ' Position is -1 when there are no announcements, and then nothing changes.
-        Kob = Me.ObjavyBindingSource.Position
-        If Kob >= 0 Then
-            Hdoc = True
-            WebBrowser1.DocumentText = "<html>  </html>"
-        End If
+        TextOb_SelectionChangeCommitted(sender, e)
     End Sub
 
     ''' <summary>
