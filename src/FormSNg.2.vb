@@ -315,6 +315,21 @@ Partial Public Class FormSNg
         ReportViewer1.RefreshReport()
         ReportViewer2.RefreshReport()
         Me.IDDataGridViewTextBoxColumn3.Visible = False
+        PozSpiskov(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a bound list filled with two or more rows shows its first row with nothing chosen
+    ''' (SelectedIndex -1). Each such list, in K or inside it, is set to its row, as .NET does itself.
+    ''' </summary>
+    Public Sub PozSpiskov(K As Control)
+        Dim Sp = TryCast(K, ComboBox)
+        If Not IsNothing(Sp) AndAlso Not IsNothing(Sp.DataSource) AndAlso Sp.SelectedIndex = -1 Then
+            Sp.SelectedIndex = Sp.BindingContext(Sp.DataSource).Position
+        End If
+        For Each D As Control In K.Controls
+            PozSpiskov(D)
+        Next
     End Sub
 
     ''' <summary>

@@ -8,6 +8,7 @@ Public Class KvitVznos
             Me.RScTableAdapter.Fill(Me.SYTEVODataSet.RSc)
             Label4.Visible = FormSNg.VybRs
             CheckRs.Visible = FormSNg.VybRs
+            FormSNg.PozSpiskov(Me)
             ReSmeta()
         Catch
             MsgBox("Отсутствует соединение с сервером")
@@ -17,6 +18,7 @@ Public Class KvitVznos
     ' The plot's debts per estimate; the sum is the debt of the chosen estimate
     Private Sub ReSmeta()
         Me.DolgUcStatTableAdapter.Fill(Me.SYTEVODataSet.DolgUcStat, CType(NomUc.SelectedValue, String))
+        FormSNg.PozSpiskov(Smeta)
         Summa.Text = CStr(Smeta.SelectedValue)
     End Sub
 

@@ -2,22 +2,24 @@ Public Class ElectricityTests
     Private Const Uc = "Т-ЭЭ1"
 
     ''' <summary>
-    ''' A single-rate plot of the owner with an opening reading of 100 kWh last month, no debt,
-    ''' and the tariff 5.50 per kWh from today; the Электроэнергия tab opened on it.
+    ''' Two single-rate plots of the owner, his only ones, with opening readings of 100 kWh (Т-ЭЭ1)
+    ''' and 200 kWh (Т-ЭЭ2) last month, no debt, and the tariff 5.50 per kWh from today; the
+    ''' Электроэнергия tab opened without choosing a plot, so on the first one.
     ''' </summary>
     Private Shared Function OpenPlot() As FormSNg
         If CInt(Scalar("SELECT COUNT(*) FROM TypTarEE WHERE TypTarif = @p0", "Однотарифный")) = 0 Then
             Exec("INSERT INTO TypTarEE (TypTarif) VALUES (@p0)", "Однотарифный")
         End If
         Dim tar = Scalar("SELECT MAX(Id) FROM TypTarEE WHERE TypTarif = @p0", "Однотарифный")
-        Exec("DELETE FROM UcetEE WHERE NomUc = @p0", Uc)
-        Exec("DELETE FROM Ucastki WHERE NomUc = @p0", Uc)
-        Exec("INSERT INTO Ucastki (NomUc, Hozjain, TarifE) VALUES (@p0, (SELECT Id FROM Hozjain WHERE FIO = @p1), @p2)", Uc, "Хозяин  73", tar)
-        Exec("INSERT INTO UcetEE (DataSnPok, Nacisleno, NomUc, KW, Tarif, Beg) VALUES (@p0, 0, @p1, 100, @p2, @p3)", Today.AddMonths(-1), Uc, tar, True)
+        Exec("DELETE FROM UcetEE WHERE NomUc IN (@p0, 'Т-ЭЭ2')", Uc)
+        Exec("DELETE FROM Ucastki WHERE Hozjain IN (SELECT Id FROM Hozjain WHERE FIO = @p0)", "Хозяин  73")
+        For Each p In {(Uc, 100), ("Т-ЭЭ2", 200)}
+            Exec("INSERT INTO Ucastki (NomUc, Hozjain, TarifE) VALUES (@p0, (SELECT Id FROM Hozjain WHERE FIO = @p1), @p2)", p.Item1, "Хозяин  73", tar)
+            Exec("INSERT INTO UcetEE (DataSnPok, Nacisleno, NomUc, KW, Tarif, Beg) VALUES (@p0, 0, @p1, @p2, @p3, @p4)", Today.AddMonths(-1), p.Item1, p.Item2, tar, True)
+        Next
         Exec("DELETE FROM TariffEE WHERE DataN >= @p0", Today)
         Exec("INSERT INTO TariffEE (DataN, Odnotar, DvuhtarDen, DvuhtarNoch) VALUES (@p0, 5.5, 6, 3)", Today)
         Dim f = Login()
-        f.NomUc.SelectedValue = Uc
         f.TabControl1.SelectedTab = f.TabPage3
         Return f
     End Function

@@ -5,13 +5,14 @@ Imports QRCoder
 Public Class ReceiptTests
     Private Const Owner As String = "Хозяин  73"
 
-    ' The owner's plot Q1: EE debt 1234.56 (opening), losses 45.50, water 500.05, gas 321.40;
-    ' the association's bank details; two accounts to choose from (the program lists all but ID 1).
+    ' The owner's plots Q1 and Q2, his only ones, each: EE debt 1234.56 (opening), water 500.05, gas;
+    ' Q1 losses 45.50, gas 321.40; the association's bank details; two accounts to choose from
+    ' (the program lists all but ID 1).
     Private Sub PutPlot()
         RemovePlot()
         Exec("UPDATE Dannye SET Rsc = '40703810000000000001', Bank = 'ПАО Банк', Bik = '044525000', KorSc = '30101810400000000225'")
         Exec("INSERT INTO RSc (ID, NomRS, NBank, BIK, RS, Naz) VALUES (901, '40703810000000000901', 'Банк А', '044525901', '30101810000000000901', 'Счет А'), (902, '40703810000000000902', 'Банк Б', '044525902', '30101810000000000902', 'Счет Б')")
-        Exec("INSERT INTO Ucastki (NomUc, Hozjain, TarifE, NDolgEE, TarifW, NDolgW, Gaz) SELECT 'Q1', Id, 1, 1234.56, 1, 500.05, true FROM Hozjain WHERE FIO = @p0", Owner)
+        Exec("INSERT INTO Ucastki (NomUc, Hozjain, TarifE, NDolgEE, TarifW, NDolgW, Gaz) SELECT n, Id, 1, 1234.56, 1, 500.05, true FROM Hozjain, (VALUES ('Q1'), ('Q2')) AS v (n) WHERE FIO = @p0", Owner)
         Exec("INSERT INTO UcetEE (DataSnPok, Nacisleno, NomUc, KW, ConctPot) VALUES (@p0, 0, 'Q1', 100, 45.5)", Date.Today.AddDays(-3))
         Exec("INSERT INTO UcetG (DataSnPok, NomUc, Nacisleno, Pok) VALUES (@p0, 'Q1', 321.4, 10)", Date.Today.AddDays(-3))
     End Sub
@@ -20,9 +21,9 @@ Public Class ReceiptTests
         Exec("DELETE FROM UcetEE WHERE NomUc = 'Q1'")
         Exec("DELETE FROM UcetG WHERE NomUc = 'Q1'")
         Exec("DELETE FROM BudUc WHERE NomUc = 'Q1'")
-        Exec("DELETE FROM StatPrih WHERE NStPrih = 'Взнос Q1'")
-        Exec("DELETE FROM TypSm WHERE NTypSm = 'Взносы Q1'")
-        Exec("DELETE FROM Ucastki WHERE NomUc = 'Q1'")
+        Exec("DELETE FROM StatPrih WHERE NStPrih IN ('Взнос Q1', 'Целевой Q1')")
+        Exec("DELETE FROM TypSm WHERE NTypSm IN ('Взносы Q1', 'Целевые Q1')")
+        Exec("DELETE FROM Ucastki WHERE Hozjain IN (SELECT Id FROM Hozjain WHERE FIO = @p0)", Owner)
         Exec("DELETE FROM RSc WHERE ID IN (901, 902)")
         Exec("UPDATE Dannye SET Rsc = NULL, Bank = NULL, Bik = NULL, KorSc = NULL, VybRSc = false, PoteriVM = false")
     End Sub
@@ -39,12 +40,6 @@ Public Class ReceiptTests
         Assert.NotNull(img)
         Dim expected = New QRCode(New QRCodeGenerator().CreateQrCode(payload, QRCodeGenerator.ECCLevel.M, True)).GetGraphic(5)
         Assert.Equal(Png(expected), Png(img))
-    End Sub
-
-    ' What the user's choice in a list does.
-    Private Shared Sub Pick(list As ComboBox, value As Object)
-        list.SelectedValue = value
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
     End Sub
 
     ' Clicks a button whose work ends in the modal receipt; a UI timer reads the receipt's report
@@ -149,31 +144,41 @@ Public Class ReceiptTests
         End Try
     End Sub
 
+    ' The dialog opens on the first plot and its first estimate: that estimate's debt is the sum.
     <Fact>
     Public Sub FeeReceiptTakesTheEstimateDebtOfThePlot()
         Try
             PutPlot()
-            Exec("INSERT INTO TypSm (NTypSm) VALUES ('Взносы Q1')")
-            Exec("INSERT INTO StatPrih (NStPrih, TypSm) SELECT 'Взнос Q1', Id FROM TypSm WHERE NTypSm = 'Взносы Q1'")
-            Exec("INSERT INTO BudUc (NomUc, StPrih, Summa, Peni, Period) SELECT 'Q1', Id, 2500, 0.75, '2024-2025' FROM StatPrih WHERE NStPrih = 'Взнос Q1'")
+            Dim debts As New Dictionary(Of String, String) From {{"Взносы Q1", "2500 руб. 75 коп."}, {"Целевые Q1", "1000 руб. 00 коп."}}
+            For Each d In {("Взносы Q1", "Взнос Q1", 2500D, 0.75D), ("Целевые Q1", "Целевой Q1", 1000D, 0D)}
+                Exec("INSERT INTO TypSm (NTypSm) VALUES (@p0)", d.Item1)
+                Exec("INSERT INTO StatPrih (NStPrih, TypSm) SELECT @p0, Id FROM TypSm WHERE NTypSm = @p1", d.Item2, d.Item1)
+                Exec("INSERT INTO BudUc (NomUc, StPrih, Summa, Peni, Period) SELECT 'Q1', Id, @p1, @p2, '2024-2025' FROM StatPrih WHERE NStPrih = @p0", d.Item2, d.Item3, d.Item4)
+            Next
             Ui(Sub()
                    Dim f = Login()
                    Dim report As String = Nothing
+                   Dim plot As String = Nothing
+                   Dim estimate As String = Nothing
                    Dim t As New Timer With {.Interval = 300}
                    AddHandler t.Tick, Sub()
                                           If Not Forms.KvitVznos.Visible Then Return
                                           t.Stop()
-                                          Pick(Forms.KvitVznos.NomUc, "Q1")
+                                          plot = Forms.KvitVznos.NomUc.Text
+                                          estimate = Forms.KvitVznos.Smeta.Text.Replace("по смете ", "")
                                           report = ReceiptOf(AddressOf Forms.KvitVznos.BKvitan.PerformClick)
                                           Forms.KvitVznos.Close()
                                       End Sub
                    f.TabControl1.SelectedTab = f.TabPage2
                    Pump()
+                   Messages.Clear()
                    t.Start()
                    f.BKvitan.PerformClick()
+                   Assert.Empty(Messages)
+                   Assert.Equal("Q1", plot)
                    Assert.NotNull(report)
-                   Assert.Contains("OsnovaniePl: Оплата по смете Взносы Q1, участок Q1 " & Owner, report)
-                   Assert.Contains("2500 руб. 75 коп.", report)
+                   Assert.Contains("OsnovaniePl: Оплата по смете " & estimate & ", участок Q1 " & Owner, report)
+                   Assert.Contains(debts(estimate), report)
                End Sub)
         Finally
             RemovePlot()

@@ -10,9 +10,13 @@ PGPORT="${PGPORT:-54330}"
 SQLPORT="${SQLPORT:-14330}"
 RUN="$REPO/.pgdata"
 
-if ! ls /usr/lib/postgresql/*/bin/initdb >/dev/null 2>&1; then
+# What a new machine lacks: PostgreSQL for the stand-in, Mono for the program it serves.
+need=()
+command -v mono >/dev/null || need+=(mono-complete)
+ls /usr/lib/postgresql/*/bin/initdb >/dev/null 2>&1 || need+=(postgresql)
+if [ ${#need[@]} -gt 0 ]; then
     apt-get update
-    DEBIAN_FRONTEND=noninteractive apt-get install -y postgresql
+    DEBIAN_FRONTEND=noninteractive apt-get install -y "${need[@]}"
 fi
 PGBIN="$(dirname "$(ls /usr/lib/postgresql/*/bin/initdb | sort -V | tail -1)")"
 DATA="$RUN/pg$PGPORT"
