@@ -215,6 +215,7 @@ Partial Public Class FormSNg
         Exit Sub
 ' Any error while deleting, opening or writing ends up here.
 Err_:
+        FileClose(FreeFNum)
 
         S = "Ошибка открытия файла " & FilePath & "!"
         BB = MsgBox(S, MsgBoxStyle.Critical, "ByteArrayToFile")
@@ -262,11 +263,10 @@ Err_:
                 StatRashTableAdapter.Fill(SYTEVODataSet.StatRash, CType(Period.SelectedValue, String), -1)
             End If
             ' A saved index is kept only if it is still within the new list; otherwise the first
-            ' item is selected. If the list is empty, setting index 0 throws, the catch ends the
-            ' method and the expense list is not refreshed.
+            ' item is selected. If the list is empty, no item is selected.
             If KSpStRFil <= SpStRashFiltr.Items.Count - 1 And KSpStRFil >= 0 Then
                 SpStRashFiltr.SelectedIndex = KSpStRFil
-            Else
+            ElseIf SpStRashFiltr.Items.Count > 0 Then
                 SpStRashFiltr.SelectedIndex = 0
             End If
             If KSpSmFil <= SpSmFiltr.Items.Count - 1 And KSpSmFil >= 0 Then SpSmFiltr.SelectedIndex = KSpSmFil
@@ -330,6 +330,8 @@ Err_:
             ' 14:30 becomes 15.03 00:00); the end date is passed with its time.
             TRashScFuTableAdapter.Fill(SYTEVODataSet.TRashScFu, CType(Period.SelectedValue, String), DateValue(CType(DateTimePicker1.Value, String)), DateTimePicker2.Value, VId, VIdSm)
         Catch ex As Exception
+            SYTEVODataSet.TRashScFu.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
 
         End Try
 

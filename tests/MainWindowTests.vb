@@ -151,6 +151,8 @@ Public Class MainWindowTests
         For Each e In {(-3, "Краска Т-Р", 700, "забор"), (-2, "Песок Т-Р", 300, "дорожки"), (-20, "Краска Т-Р", 999, "давно")}
             Exec("INSERT INTO TRash (Data, StRash, Summa, Period, ODD) SELECT @p0, Id, @p1, '2024-2025', @p2 FROM StatRash WHERE NStRash = @p3", Today.AddDays(e.Item1), e.Item3, e.Item4, e.Item2)
         Next
+        Exec("DELETE FROM TPeriod WHERE Period = '2032-2033'")
+        Exec("INSERT INTO TPeriod (Period) VALUES ('2032-2033')")
         Ui(Sub()
                Dim f = Login()
                f.TabControl1.SelectedTab = f.TabPage5
@@ -161,6 +163,12 @@ Public Class MainWindowTests
                Pump(1000)
                Assert.True(f.SpStRashFiltr.Visible)
                Assert.Equal({"Песок Т-Р|300.0000|дорожки"}, Shown(f.TRashod, "NStRash", "Summa", "ODD"))
+               ' A period without expense items empties the item list, and the expenses follow the period.
+               f.TabControl1.SelectedTab = f.TabPage1
+               Pick(f.Period, "2032-2033")
+               f.TabControl1.SelectedTab = f.TabPage5
+               Pump(1000)
+               Assert.Empty(Shown(f.TRashod, "NStRash"))
            End Sub)
     End Sub
 
