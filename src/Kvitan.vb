@@ -19,7 +19,7 @@ Public Class Kvitan
             Dim repParamBik As ReportParameter 'передаем в ЯО Бик
             Dim repParamKorSc As ReportParameter 'передаем в ЯО КС
             If FormSNg.VybRs Then
-                ' If no account has IdRs, First throws, the empty Catch swallows it and the report
+                ' If no account has IdRs, First throws, the Catch reports the error and the report
                 ' is never shown.
                 repParamRsc = New ReportParameter("RSc", Me.RScTableAdapter.GetDataRsPoId(FormSNg.IdRs).First.NomRS) 'передаем в ЯО Счет
                 repParamBank = New ReportParameter("Bank", Me.RScTableAdapter.GetDataRsPoId(FormSNg.IdRs).First.NBank) 'передаем в ЯО Банк
@@ -73,7 +73,8 @@ Public Class Kvitan
 
             Me.ReportViewer.RefreshReport()
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
