@@ -150,7 +150,7 @@ Namespace SYTEVODataSetTableAdapters
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [TypSm] SET [NTypSm] = @NTypSm WHERE (([Id] = @Original_Id) AND ((@IsNull_"& _ 
-                "NTypSm = 1 AND [NTypSm] IS NULL) OR ([NTypSm] = @Original_NTypSm)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Id, NType"& _ 
+                "NTypSm = 1 AND [NTypSm] IS NULL) OR ([NTypSm] = @Original_NTypSm)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Id, NTyp"& _ 
                 "Sm FROM TypSm WHERE (Id = @Id)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@NTypSm", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NTypSm", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
