@@ -197,9 +197,7 @@ Partial Public Class FormSNg
 
     Public Sub ByteArrayToFile(FilePath As String, ArrByte() As Byte)
         On Error GoTo Err_
-        Dim FreeFNum As Integer, Msg As String
-
-        Dim BB As Long
+        Dim FreeFNum As Integer
         Dim S As String
 
         ' Dir returns an empty string when the file does not exist.
@@ -210,21 +208,19 @@ Partial Public Class FormSNg
         If S <> "" Then Kill(FilePath)
         FileOpen(FreeFNum, FilePath, OpenMode.Binary)
         FilePut(FreeFNum, ArrByte)
-        S = ""
         FileClose(FreeFNum)
         Exit Sub
 ' Any error while deleting, opening or writing ends up here.
 Err_:
         FileClose(FreeFNum)
 
-        S = "Ошибка открытия файла " & FilePath & "!"
-        BB = MsgBox(S, MsgBoxStyle.Critical, "ByteArrayToFile")
+        MsgBox("Ошибка открытия файла " & FilePath & "!", MsgBoxStyle.Critical, "ByteArrayToFile")
     End Sub
 
 
     Private Sub TextOb_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles TextOb.SelectionChangeCommitted
         ' SelectedIndex is -1 when nothing is selected, and then the document is left unchanged.
-        Kob = CType(TextOb.SelectedIndex, Integer)
+        Kob = TextOb.SelectedIndex
 
 
         If Kob >= 0 Then

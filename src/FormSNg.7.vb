@@ -4,7 +4,7 @@ Partial Public Class FormSNg
 #Region "Сайт"
     ''' <summary>
     ''' "&lt;&lt;", "&lt;", "&gt;", "&gt;&gt;": the first, previous, next or last announcement, then shown as a
-    ''' choice in TextOb is. At the first or last one the position stays and the same document is shown again.
+    ''' choice in TextOb would be. At the first or last one the position stays and the same document is shown again.
     ''' </summary>
     Private Sub ButtonBB_Click(sender As Object, e As EventArgs) Handles ButtonBB.Click
         Me.ObjavyBindingSource.MoveFirst()
