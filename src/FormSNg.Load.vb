@@ -128,7 +128,7 @@ Partial Public Class FormSNg
             Me.IdVoprDataGridViewTextBoxColumn.Visible = False
             Me.IDDataGridViewTextBoxColumn3.Visible = False
 
-            If IsNumeric(5.1) Then Tochka = True Else Tochka = False
+            If IsNumeric("5.1") Then Tochka = True Else Tochka = False
 
             If VybRs Then
                 Label42.Visible = True

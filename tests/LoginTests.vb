@@ -7,6 +7,15 @@ Public Class LoginTests
                Assert.False(Forms.LoginForm1.Visible)
                Assert.Equal("Хозяин  73", f.Hozjain.Text)
                Assert.Equal("Хозяин  73", ObleRo.My.MySettings.Default.Vladel)
+               Assert.True(f.Tochka)
+               ' On a machine whose decimal separator is a comma.
+               Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+               Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+               Try
+                   Assert.False(Login().Tochka)
+               Finally
+                   Threading.Thread.CurrentThread.CurrentCulture = culture
+               End Try
            End Sub)
     End Sub
 
